@@ -1,0 +1,154 @@
+Imports System.IO
+Public Class Aide
+    Public req As String
+    'Détermine le nom du pays en fonction de son code.
+    Private Function nom_pays(ByVal filename As String) As String
+        Dim categorie As String = ""
+
+        ' Matching ignores case. An unknown code leaves the name empty, so that table cell stays
+        ' blank.
+        Select Case filename.ToLower
+            Case "rus"
+                categorie = "russie"
+            Case "fra"
+                categorie = "france"
+            Case "arg"
+                categorie = "argentine"
+            Case "aus"
+                categorie = "australie"
+            Case "bra"
+                categorie = "brésil"
+            Case "can"
+                categorie = "canada"
+            Case "chl"
+                categorie = "chili"
+            Case "chn"
+                categorie = "chine"
+            Case "civ"
+                categorie = "civil"
+            Case "deu"
+                categorie = "allemagne"
+            Case "dza"
+                categorie = "algérie"
+            Case "ecu"
+                categorie = "équateur"
+            Case "egy"
+                categorie = "égypte"
+            Case "esp"
+                categorie = "espagne"
+            Case "gbr"
+                categorie = "grande-bretagne"
+            Case "idn"
+                categorie = "indonésie"
+            Case "ind"
+                categorie = "inde"
+            Case "irn"
+                categorie = "iran"
+            Case "isr"
+                categorie = "israël"
+            Case "ita"
+                categorie = "italie"
+            Case "jpn"
+                categorie = "japon"
+            Case "kor"
+                categorie = "corée du sud"
+            Case "lby"
+                categorie = "libie"
+            Case "mys"
+                categorie = "malaisie"
+            Case "nld"
+                categorie = "hollande"
+            Case "nor"
+                categorie = "norvège"
+            Case "nzl"
+                categorie = "nouvelle zélande"
+            Case "pak"
+                categorie = "pakistan"
+            Case "per"
+                categorie = "pérou"
+            Case "pol"
+                categorie = "pologne"
+            Case "prk"
+                categorie = "corée du nord"
+            Case "sgp"
+                categorie = "singapour"
+            Case "tha"
+                categorie = "thaïlande"
+            Case "tur"
+                categorie = "turquie"
+            Case "twn"
+                categorie = "taïwan"
+            Case "usa"
+                categorie = "états-unis"
+            Case "ven"
+                categorie = "vénézuella"
+            Case "vnm"
+                categorie = "vietnam"
+            Case "yug"
+                categorie = "yougoslavie"
+            Case "col"
+                categorie = "colombie"
+        End Select
+        ' Uppercased for display, for example "corée du sud" gives "CORÉE DU SUD".
+        Return categorie.ToUpper
+    End Function
+    Private Sub notif_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        WebBrowser1.Visible = False
+    End Sub
+    Private Sub notif_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' req must be set before the form loads. Any other value leaves Label1 with its
+        ' design-time text.
+        Select Case req
+            Case "modif"
+                Label1.Text = "Pour modifier les propriétés d'une plateforme, sélectionnez le tracker n°1 en bas de l'interface puis double-cliquez sur la plateforme à modifier dans la liste. Quand les propriétés sont affichées dans le tracker n°1, rendez vous dans 'OPTIONS > Base de données > Modifier 'Nom_de_la_plateforme'. Une nouvelle fenêtre s'affiche. Modifier les paramètres désirés puis cliquez sur le bouton 'MODIFIER'. Les modifications seront effectives au prochain lancement de PFrequency."
+            Case "supprime"
+                Label1.Text = "Pour supprimer une plateforme, sélectionnez le tracker n°1 en bas de l'interface puis double-cliquez sur la plateforme à supprimer dans la liste. Quand le tracker n°1 est rempli, rendez vous dans 'OPTIONS > Base de données > Supprimer 'Nom_de_la_plateforme'. Une nouvelle fenêtre s'affiche. Cliquez sur 'SUPPRIMER' pour supprimer la plateforme. ATTENTION ! : La suppression est irreversible."
+            Case "aide_flag"
+                ' False overwrites any earlier page. ISO-8859-1 keeps the French accents readable
+                ' in the generated HTML.
+                Dim SW As New StreamWriter(("flag.htm"), False, System.Text.Encoding.GetEncoding("iso-8859-1"))
+                SW.WriteLine("<html><body style=""border:1px solid lime; background-color:black; color:lime;""><head></head><p>Ci-dessous la liste des pays présents dans PFrequency avec leur code OTAN respectif et leur nom.<br> Aidez vous de cette liste pour assigner le code OTAN à votre nouvelle plateforme.</p><table style=""width:100%;"">")
+                Dim INPUTs As String = "<tr ><td style=""border-bottom:solid 1px lime;"" width=""25%"">Drapeaux</td><td style=""border-bottom:solid 1px lime;"" width=""25%"">Codes OTAN</td><td style=""border-bottom:solid 1px lime;"" width=""40%"">Pays</td></tr>"
+                ' Starts at -1 because it is incremented before use, so the first key pairs with
+                ' image 0.
+                Dim i As Integer = -1
+
+                ' Does nothing if the folder already exists, and must run before any image is
+                ' saved into it.
+                IO.Directory.CreateDirectory(My.Application.Info.DirectoryPath + "\flags")
+
+                ' Each key is paired with the image at the same position, and the key becomes the
+                ' saved file name.
+                For Each img As String In Interface_principale.ImageList1.Images.Keys
+                    i += 1
+                    PictureBox2.Image = Interface_principale.ImageList1.Images.Item(i)
+                    PictureBox2.Image.Save(My.Application.Info.DirectoryPath + "\flags\" & img)
+                Next
+
+                ' Rows are built from whatever files sit in the folder, including files left by
+                ' earlier runs.
+                Dim exe As String() = IO.Directory.GetFiles(My.Application.Info.DirectoryPath + "\flags\")
+
+                For n As Integer = 0 To exe.Length - 1
+
+                    ' The file name without its extension is taken as the code, for example
+                    ' "fra.png" gives code "fra" and country "FRANCE".
+                    INPUTs = INPUTs + "<tr><td><img src=""" & exe(n) & """/ ></td><td>" & System.IO.Path.GetFileNameWithoutExtension(exe(n)) + "</td><td>" & (nom_pays(System.IO.Path.GetFileNameWithoutExtension(exe(n)))) + "</td></tr>"
+                Next
+                SW.WriteLine(INPUTs)
+                SW.WriteLine("</table></body></html>")
+                ' The file must be complete and closed before the browser loads it below.
+                SW.Flush()
+                SW.Close()
+                SW.Dispose()
+
+                WebBrowser1.Navigate("file:///" + My.Application.Info.DirectoryPath + "\flag.htm")
+        End Select
+    End Sub
+    'Action du bouton fermer.
+    Private Sub btn_getsql_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_fermer.Click
+        WebBrowser1.Visible = False
+        Me.Close()
+    End Sub
+
+End Class

@@ -1,0 +1,52 @@
+Partial Class Interface_principale
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents btn_valide_sever As System.Windows.Forms.Button
+    Friend WithEvents txb_server As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_ver_bdd As System.Windows.Forms.Label
+    Friend WithEvents lbl_notif As System.Windows.Forms.LinkLabel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents lbl_mir As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents txb_mir_cap As System.Windows.Forms.TextBox
+    Friend WithEvents txb_mir_azi As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents txb_plateforme As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents btn_coque As System.Windows.Forms.Button
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txb_coque_F2 As System.Windows.Forms.TextBox
+    Friend WithEvents txb_coque_F3 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents T2 As System.Windows.Forms.Label
+    Friend WithEvents T1 As System.Windows.Forms.Label
+    Friend WithEvents RdB2 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rdb1 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txb_Pale As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents txb_active_int As System.Windows.Forms.TextBox
+    Friend WithEvents tolerence As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents txb_sph_F4 As System.Windows.Forms.TextBox
+    Friend WithEvents txb_sph_F5 As System.Windows.Forms.TextBox
+    Friend WithEvents btn_sph As System.Windows.Forms.Button
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txb_rem_F1 As System.Windows.Forms.TextBox
+    Friend WithEvents Txb_rem_F2 As System.Windows.Forms.TextBox
+    Friend WithEvents txb_rem_F3 As System.Windows.Forms.TextBox
+    Friend WithEvents btn_rem As System.Windows.Forms.Button
+    Friend WithEvents btn_all_pf As System.Windows.Forms.Button
+End Class
