@@ -420,8 +420,8 @@ Partial Public Class Interface_principale
         End If
     End Sub
 
-    Private Sub tolerence_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) _
-        Handles tolerence.MouseUp
+    Private Sub tolerence_MouseUp(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+        Handles tolerence.MouseUp, tolerence.ValueChanged
         ' last_freq holds the name of the last used frequency box or button; empty means none has
         ' been used yet.
         If My.Settings.last_freq <> "" Then

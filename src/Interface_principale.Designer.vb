@@ -129,9 +129,7 @@ Partial Class Interface_principale
         '
         'drapeau
         '
-        Me.drapeau.Checked = True
         Me.drapeau.CheckOnClick = True
-        Me.drapeau.CheckState = System.Windows.Forms.CheckState.Checked
         Me.drapeau.Name = "drapeau"
         Me.drapeau.Text = "Afficher les drapeaux"
         '
@@ -162,9 +160,7 @@ Partial Class Interface_principale
         '
         'itm_maj_auto
         '
-        Me.itm_maj_auto.Checked = True
         Me.itm_maj_auto.CheckOnClick = True
-        Me.itm_maj_auto.CheckState = System.Windows.Forms.CheckState.Checked
         Me.itm_maj_auto.Name = "itm_maj_auto"
         Me.itm_maj_auto.Text = "Mises à jour auto"
         '
