@@ -122,7 +122,7 @@ Public Class Aide
                 For Each img As String In Interface_principale.ImageList1.Images.Keys
                     i += 1
                     PictureBox2.Image = Interface_principale.ImageList1.Images.Item(i)
-                    PictureBox2.Image.Save(My.Application.Info.DirectoryPath + "\flags\" & img)
+                    PictureBox2.Image.Save(My.Application.Info.DirectoryPath + "/flags/" & img)
                 Next
 
                 ' Rows are built from whatever files sit in the folder, including files left by

@@ -349,6 +349,7 @@ Partial Public Class Interface_principale
         Handles ajout_pf.Click
         PFProperty.action = ("add")
         PFProperty.ShowDialog()
+        PFProperty.Dispose()
     End Sub
 
     Private Sub ModifierUnePlateformeToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
@@ -359,6 +360,7 @@ Partial Public Class Interface_principale
         If ModifierUnePlateformeToolStripMenuItem.Text = "Modifier un objet" Then
             Aide.req = "modif"
             Aide.ShowDialog()
+            Aide.Dispose()
         Else
             ' Mid is 1-based: starting at 4 drops the "=> " prefix. The trailing " | " leaves a
             ' 13th, empty element that is not used.
@@ -383,6 +385,7 @@ Partial Public Class Interface_principale
                 ' pf gets the whole line without the prefix, trailing separator included.
                 .pf = (lignette)
                 .ShowDialog()
+                .Dispose()
             End With
 
         End If
@@ -395,6 +398,7 @@ Partial Public Class Interface_principale
         If Supprimer_plateforme.Text = "Supprimer un objet" Then
             Aide.req = "supprime"
             Aide.ShowDialog()
+            Aide.Dispose()
         Else
             Dim lignette As String = Mid(T1.Text, 4)
             Dim ligne_defaite() As String = Split(lignette, " | ")
@@ -416,6 +420,7 @@ Partial Public Class Interface_principale
                 .action = ("delete")
                 .pf = (lignette)
                 .ShowDialog()
+                .Dispose()
             End With
         End If
     End Sub

@@ -213,5 +213,6 @@ Public Class PFProperty
         Aide.WebBrowser1.Visible = True
         Aide.req = "aide_flag"
         Aide.ShowDialog()
+        Aide.Dispose()
     End Sub
 End Class

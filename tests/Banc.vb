@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports System.Linq
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -11,7 +12,12 @@ Public MustInherit Class Banc
 
     Protected ReadOnly dossier As String = Path.GetDirectoryName(GetType(Interface_principale).Assembly.Location)
 
+    ''' <summary>The first error raised inside a dialog or an event loop; the test fails with it.</summary>
+    Private Shared erreur As Exception
+
     Protected Sub New()
+        erreur = Nothing
+        AddHandler Application.ThreadException, AddressOf Intercepter
         File.Copy(Path.Combine(dossier, "base", "pfrequency.csv"), Path.Combine(dossier, "pfrequency.csv"), True)
         Environment.CurrentDirectory = dossier
         Global.PFrequency_v4T.My.MySettings.Default.Reset()
@@ -37,9 +43,53 @@ Public MustInherit Class Banc
         Return (From it As ListViewItem In f.lstv_platform.Items Select it.Text).ToList()
     End Function
 
+    ''' <summary>Runs the action once the dialog is shown, then closes it if the action left it open.</summary>
+    Protected Shared Sub AuPremierAffichage(dialogue As Form, action As Action)
+        Dim gestionnaire As EventHandler = Nothing
+        gestionnaire = Sub()
+                           RemoveHandler dialogue.Shown, gestionnaire
+                           Try
+                               action()
+                           Catch ex As Exception
+                               erreur = If(erreur, ex)
+                           Finally
+                               If dialogue.Visible Then dialogue.Close()
+                           End Try
+                       End Sub
+        AddHandler dialogue.Shown, gestionnaire
+    End Sub
+
+    ''' <summary>Runs the action and closes the message box that it opens; returns the message, or Nothing.</summary>
+    Protected Shared Function MessageDe(action As Action) As String
+        Dim texte As String = Nothing
+        Dim minuteur As New Timer With {.Interval = 50}
+        AddHandler minuteur.Tick, Sub()
+                                      For Each boite In Application.OpenForms.Cast(Of Form)().Where(Function(b) b.GetType().Name = "MessageBoxForm").ToList()
+                                          texte = CStr(boite.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(boite))
+                                          boite.Close()
+                                      Next
+                                  End Sub
+        minuteur.Start()
+        action()
+        minuteur.Dispose()
+        Return texte
+    End Function
+
+    Private Shared Sub Intercepter(sender As Object, e As Threading.ThreadExceptionEventArgs)
+        erreur = If(erreur, e.Exception)
+    End Sub
+
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        RemoveHandler Application.ThreadException, AddressOf Intercepter
+        With Global.PFrequency_v4T.My.MyProject.Forms
+            .PFProperty = Nothing
+            .Aide = Nothing
+            .APropos = Nothing
+            .Manuel = Nothing
+        End With
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             f.Dispose()
         Next
+        If erreur IsNot Nothing Then Throw New Exception("Erreur dans un dialogue", erreur)
     End Sub
 End Class
