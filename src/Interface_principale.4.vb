@@ -235,8 +235,18 @@ Partial Public Class Interface_principale
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles PictureBox1.Click
-        System.Diagnostics.Process.Start("http://" + My.Settings.serveur +
+        ouvrir_page("http://" + My.Settings.serveur +
         "/index.php?get=jeux&section=dw&article=PFrequency.htm")
+    End Sub
+
+    ' Ouvre la page dans le navigateur. Sous Mono, Process.Start refuse une adresse web : xdg-open
+    ' prend alors le relais.
+    Private Sub ouvrir_page(ByVal url As String)
+        Try
+            System.Diagnostics.Process.Start(url)
+        Catch ex As System.ComponentModel.Win32Exception
+            System.Diagnostics.Process.Start("xdg-open", url)
+        End Try
     End Sub
 
     Private Sub btn_valide_sever_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
@@ -318,7 +328,7 @@ Partial Public Class Interface_principale
         Dim url As String = ""
         ' Shown only when the online version differs; opens the download page on the configured
         ' server.
-        System.Diagnostics.Process.Start("http://" + My.Settings.serveur +
+        ouvrir_page("http://" + My.Settings.serveur +
         "/index.php?get=jeux&section=dw&article=PFrequency.htm")
     End Sub
 

@@ -2,7 +2,9 @@ Public Class Manuel
 
     Private Sub Manuel_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Overwrites the local copy on every load, with no progress dialog and a 100000 ms (100 s)
-        ' timeout; a failed download throws before the page is shown.
+        ' timeout; a failed download throws before the page is shown. Mono's DownloadFile does not
+        ' create the help folder, so it is made first.
+        IO.Directory.CreateDirectory(My.Application.Info.DirectoryPath & "\help")
         My.Computer.Network.DownloadFile _
         ( _
         "https://downloads.example/pfrequency/manuelpfrequency.htm", _
