@@ -39,7 +39,7 @@ Module Mandataire
     End Function
 
     Private Sub Fabriquer(ByVal dossier As String)
-        Executer("openssl", "req -x509 -newkey rsa:2048 -nodes -days 365 -subj /CN=downloads.example" _
+        Executer("openssl", "req -x509 -newkey rsa:2048 -nodes -days 365 -subj /O=mandataire-" & Date.Now.Ticks & "/CN=downloads.example" _
                  & " -addext subjectAltName=DNS:downloads.example,DNS:files.example -keyout cle.pem -out cert.pem", dossier)
         Executer("openssl", "pkcs12 -export -inkey cle.pem -in cert.pem -out cert.pfx -passout pass:mandataire" _
                  & " -keypbe PBE-SHA1-3DES -certpbe PBE-SHA1-3DES -macalg sha1", dossier)
