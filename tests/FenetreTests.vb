@@ -202,6 +202,7 @@ Public Class FenetreTests
         Assert.False(f.drapeau.Checked)
         Assert.False(f.itm_maj_auto.Checked)
         Assert.NotNull(f.drapeau.Image)
+        Assert.Equal("server.example", Global.PFrequency_v4T.My.MySettings.Default.serveur)
     End Sub
 
     <Fact>
