@@ -642,6 +642,7 @@ Partial Public Class Interface_principale
     Private Sub AProposDePFrequencyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles AProposDePFrequencyToolStripMenuItem.Click
         APropos.ShowDialog()
+        APropos.Dispose()
     End Sub
 
     Private Sub MisesàjourAutoToolStripMenuItem_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _

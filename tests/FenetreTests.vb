@@ -207,14 +207,16 @@ Public Class FenetreTests
 
     <Fact>
     Public Sub L_icone_de_redemarrage_relance_le_programme_et_ferme_celui_ci()
+        Dim instances = Function() Directory.GetDirectories("/proc").Where(
+            Function(d) File.Exists(d & "/cmdline") AndAlso File.ReadAllText(d & "/cmdline").Contains("PFrequency v4T.exe")).Select(Function(d) Path.GetFileName(d)).ToList()
+        Dim avant = instances()
         Dim f = Demarrer()
         Declencher(f.PictureBox3, "Click", EventArgs.Empty)
         Assert.True(f.IsDisposed)
         Dim relance As Process = Nothing
         For essai = 1 To 50
-            relance = Process.GetProcesses().FirstOrDefault(
-                Function(p) File.Exists("/proc/" & p.Id & "/cmdline") AndAlso File.ReadAllText("/proc/" & p.Id & "/cmdline").Contains("PFrequency v4T.exe"))
-            If relance IsNot Nothing Then Exit For
+            Dim nouvelle = instances().Except(avant).FirstOrDefault()
+            If nouvelle IsNot Nothing Then relance = Process.GetProcessById(CInt(nouvelle)) : Exit For
             Threading.Thread.Sleep(100)
         Next
         Assert.NotNull(relance)
