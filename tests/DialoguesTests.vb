@@ -134,7 +134,6 @@ Public Class DialoguesTests
                                             etats.Add(apropos.lbl_ver_bdd.Text)
                                         End Sub)
             f.AProposDePFrequencyToolStripMenuItem.PerformClick()
-            Formulaires.APropos = Nothing
         Next
         Assert.Equal({"Base de données 2026.12 (m-à-j désactivée)", "Base de données 2026.12 (à jour)", "Base de données 2026.12 (obselète)"}, etats)
     End Sub
