@@ -23,6 +23,19 @@ Public MustInherit Class Banc
         Global.PFrequency_v4T.My.MySettings.Default.Reset()
     End Sub
 
+    ''' <summary>The program's My.Forms and My.Settings, which it keeps as Friend.</summary>
+    Protected Shared ReadOnly Property Formulaires As Object
+        Get
+            Return Global.PFrequency_v4T.My.MyProject.Forms
+        End Get
+    End Property
+
+    Protected Shared ReadOnly Property Reglages As Object
+        Get
+            Return Global.PFrequency_v4T.My.MySettings.Default
+        End Get
+    End Property
+
     ''' <summary>The main form as the program creates it: MyApplication.OnCreateMainForm, then shown.</summary>
     Protected Function Demarrer() As Interface_principale
         Dim app As Object = Global.PFrequency_v4T.My.MyProject.Application

@@ -1,12 +1,6 @@
 Public Class DialoguesTests
     Inherits Banc
 
-    Private ReadOnly Property Formulaires As Object
-        Get
-            Return Global.PFrequency_v4T.My.MyProject.Forms
-        End Get
-    End Property
-
     Private Function Base() As String()
         Return File.ReadAllLines(Path.Combine(dossier, "pfrequency.csv"))
     End Function
@@ -122,11 +116,10 @@ Public Class DialoguesTests
     <Fact>
     Public Sub A_propos_donne_la_version_et_l_etat_de_la_base()
         Dim f = Demarrer()
-        Dim reglages = Global.PFrequency_v4T.My.MySettings.Default
         Dim etats As New List(Of String)
         For Each etat In {(False, False), (True, True), (True, False)}
-            reglages.maj = etat.Item1
-            reglages.ajour = etat.Item2
+            Reglages.maj = etat.Item1
+            Reglages.ajour = etat.Item2
             Dim apropos As APropos = Formulaires.APropos
             AuPremierAffichage(apropos, Sub()
                                             Assert.Equal("Version 4.0.1.0", apropos.lbl_version.Text)

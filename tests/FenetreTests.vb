@@ -156,7 +156,7 @@ Public Class FenetreTests
         Assert.Equal(New Point(f.lstv_platform.Left + r.X + 45, f.lstv_platform.Top + r.Y + 18), f.PictureBox2.Location)
         Declencher(f.lstv_platform, "MouseLeave", EventArgs.Empty)
         f.drapeau.PerformClick()
-        Assert.False(Global.PFrequency_v4T.My.MySettings.Default.affiche_drapeau)
+        Assert.False(Reglages.affiche_drapeau)
         Declencher(f.lstv_platform, "MouseMove", survol)
         Assert.False(f.PictureBox2.Visible)
     End Sub
@@ -166,10 +166,10 @@ Public Class FenetreTests
         Dim f = Demarrer()
         Assert.Null(f.itm_maj_auto.Image)
         f.itm_maj_auto.PerformClick()
-        Assert.False(Global.PFrequency_v4T.My.MySettings.Default.maj)
+        Assert.False(Reglages.maj)
         Assert.NotNull(f.itm_maj_auto.Image)
         f.itm_maj_auto.PerformClick()
-        Assert.True(Global.PFrequency_v4T.My.MySettings.Default.maj)
+        Assert.True(Reglages.maj)
     End Sub
 
     <Fact>
@@ -196,13 +196,13 @@ Public Class FenetreTests
         f.Close()
         ' What the application framework does at shutdown.
         Assert.True(Global.PFrequency_v4T.My.MyProject.Application.SaveMySettingsOnExit)
-        Global.PFrequency_v4T.My.MySettings.Default.Save()
-        Global.PFrequency_v4T.My.MySettings.Default.Reload()
+        Reglages.Save()
+        Reglages.Reload()
         f = Demarrer()
         Assert.False(f.drapeau.Checked)
         Assert.False(f.itm_maj_auto.Checked)
         Assert.NotNull(f.drapeau.Image)
-        Assert.Equal("server.example", Global.PFrequency_v4T.My.MySettings.Default.serveur)
+        Assert.Equal("server.example", Reglages.serveur)
     End Sub
 
     <Fact>

@@ -29,17 +29,13 @@ Public Class ServeurTests
         Assert.False(mandataire.Value.HasExited)
     End Sub
 
-    Private Function Reglages() As Object
-        Return Global.PFrequency_v4T.My.MySettings.Default
-    End Function
-
     Private Sub Tourner(f As Interface_principale)
         Declencher(f.lstv_platform, "MouseWheel", New MouseEventArgs(MouseButtons.None, 0, 30, 30, -120))
     End Sub
 
     Private Function EtatAPropos() As String
         Dim etat As String = Nothing
-        Dim apropos As APropos = Global.PFrequency_v4T.My.MyProject.Forms.APropos
+        Dim apropos As APropos = Formulaires.APropos
         AuPremierAffichage(apropos, Sub() etat = apropos.lbl_ver_bdd.Text)
         apropos.ShowDialog()
         Return etat
@@ -52,7 +48,7 @@ Public Class ServeurTests
         File.WriteAllLines("pfrequency.csv", lignes)
         Dim f = Demarrer()
         Tourner(f)
-        Assert.True(Reglages().ajour)
+        Assert.True(Reglages.ajour)
         Assert.False(File.Exists(Path.Combine(dossier, "ver_bdd_pfrequency_new.maj")))
         Assert.Equal("", f.lbl_notif.Text)
         Assert.EndsWith("(à jour)", EtatAPropos())
@@ -62,7 +58,7 @@ Public Class ServeurTests
     Public Sub Une_autre_version_en_ligne_s_annonce_une_seule_fois()
         Dim f = Demarrer()
         Tourner(f)
-        Assert.False(Reglages().ajour)
+        Assert.False(Reglages.ajour)
         Assert.Equal("Une mise-à-jour est disponible... Cliquez pour la télécharger.", f.lbl_notif.Text)
         Assert.Equal("2027.01", File.ReadAllLines(Path.Combine(dossier, "ver_bdd_pfrequency_new.maj"))(1))
         Assert.EndsWith("(obselète)", EtatAPropos())
@@ -94,7 +90,7 @@ Public Class ServeurTests
         Assert.Equal("server.example", f.txb_server.Text)
         f.txb_server.Text = "pfrequency.test"
         f.btn_valide_sever.PerformClick()
-        Assert.Equal("pfrequency.test", Reglages().serveur)
+        Assert.Equal("pfrequency.test", Reglages.serveur)
         Declencher(f.PictureBox1, "Click", EventArgs.Empty)
         Declencher(f.lbl_notif, "LinkClicked", New LinkLabelLinkClickedEventArgs(New LinkLabel.Link()))
         For essai = 1 To 50
@@ -108,7 +104,7 @@ Public Class ServeurTests
     <Fact>
     Public Sub Le_manuel_est_telecharge_dans_le_dossier_d_aide()
         Dim f = Demarrer()
-        Dim manuel As Manuel = Global.PFrequency_v4T.My.MyProject.Forms.Manuel
+        Dim manuel As Manuel = Formulaires.Manuel
         Dim copie = Path.Combine(dossier, "help", "manuelpfrequency.htm")
         If File.Exists(copie) Then File.Delete(copie)
         AuPremierAffichage(manuel, Sub() manuel.retour.PerformClick())
