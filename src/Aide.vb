@@ -104,10 +104,6 @@ Public Class Aide
             Case "supprime"
                 Label1.Text = "Pour supprimer une plateforme, sélectionnez le tracker n°1 en bas de l'interface puis double-cliquez sur la plateforme à supprimer dans la liste. Quand le tracker n°1 est rempli, rendez vous dans 'OPTIONS > Base de données > Supprimer 'Nom_de_la_plateforme'. Une nouvelle fenêtre s'affiche. Cliquez sur 'SUPPRIMER' pour supprimer la plateforme. ATTENTION ! : La suppression est irreversible."
             Case "aide_flag"
-                ' False overwrites any earlier page. ISO-8859-1 keeps the French accents readable
-                ' in the generated HTML.
-                Dim SW As New StreamWriter(("flag.htm"), False, System.Text.Encoding.GetEncoding("iso-8859-1"))
-                SW.WriteLine("<html><body style=""border:1px solid lime; background-color:black; color:lime;""><head></head><p>Ci-dessous la liste des pays présents dans PFrequency avec leur code OTAN respectif et leur nom.<br> Aidez vous de cette liste pour assigner le code OTAN à votre nouvelle plateforme.</p><table style=""width:100%;"">")
                 Dim INPUTs As String = "<tr ><td style=""border-bottom:solid 1px lime;"" width=""25%"">Drapeaux</td><td style=""border-bottom:solid 1px lime;"" width=""25%"">Codes OTAN</td><td style=""border-bottom:solid 1px lime;"" width=""40%"">Pays</td></tr>"
                 ' Starts at -1 because it is incremented before use, so the first key pairs with
                 ' image 0.
@@ -135,6 +131,11 @@ Public Class Aide
                     ' "fra.png" gives code "fra" and country "FRANCE".
                     INPUTs = INPUTs + "<tr><td><img src=""" & exe(n) & """/ ></td><td>" & System.IO.Path.GetFileNameWithoutExtension(exe(n)) + "</td><td>" & (nom_pays(System.IO.Path.GetFileNameWithoutExtension(exe(n)))) + "</td></tr>"
                 Next
+                ' Opened once the flags are saved, so a failure there leaves no file open, and in
+                ' the application folder, where the browser loads it. False overwrites any earlier
+                ' page. ISO-8859-1 keeps the French accents readable in the generated HTML.
+                Dim SW As New StreamWriter(My.Application.Info.DirectoryPath + "\flag.htm", False, System.Text.Encoding.GetEncoding("iso-8859-1"))
+                SW.WriteLine("<html><body style=""border:1px solid lime; background-color:black; color:lime;""><head></head><p>Ci-dessous la liste des pays présents dans PFrequency avec leur code OTAN respectif et leur nom.<br> Aidez vous de cette liste pour assigner le code OTAN à votre nouvelle plateforme.</p><table style=""width:100%;"">")
                 SW.WriteLine(INPUTs)
                 SW.WriteLine("</table></body></html>")
                 ' The file must be complete and closed before the browser loads it below.

@@ -519,10 +519,10 @@ Partial Public Class Interface_principale
             ' azimuth 10 gives 590, which becomes 230. Heading 30 with azimuth 80 gives −20, which
             ' becomes 340.
             If res < 0 Then res += 360
-            If res > 360 Then res -= 360
-            ' Values below 100 get one leading zero, so 70 is shown as "070".
+            If res >= 360 Then res -= 360
+            ' Values below 100 are padded to three digits, so 70 is shown as "070" and 5 as "005".
             If res < 100 Then
-                lbl_mir.Text = "0" & res.ToString
+                lbl_mir.Text = res.ToString("000")
             Else
                 lbl_mir.Text = res.ToString
             End If

@@ -34,7 +34,7 @@ Partial Public Class Interface_principale
             Else
                 ' Mirror bearing is 2 × cap − azi, e.g. cap 90 and azi 40 give 140; cap 10 and azi
                 ' 300 give −280, which wraps to 80. With both inputs in 0–359 one wrap is enough,
-                ' so the result ends in 0–360.
+                ' so the result ends in 0–359.
                 Dim result As Integer = cap - azi
                 Dim result2 As Integer = (cap + result)
 
@@ -42,13 +42,13 @@ Partial Public Class Interface_principale
                     result2 = result2 + 360
                 End If
 
-                If result2 > 360 Then
+                If result2 >= 360 Then
                     result2 = result2 - 360
                 End If
 
-                ' One leading zero is added below 100, so 80 shows as "080".
+                ' Below 100 the bearing is padded to three digits, so 80 shows as "080".
                 If result2 < 100 Then
-                    lbl_mir.Text = ("0" + result2.ToString)
+                    lbl_mir.Text = (result2.ToString("000"))
                 Else
                     lbl_mir.Text = (result2.ToString)
                 End If
@@ -337,9 +337,9 @@ Partial Public Class Interface_principale
 
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles PictureBox3.Click
-        ' The executable name is resolved against the current working directory, not the
-        ' application folder.
-        System.Diagnostics.Process.Start("PFrequency v4T.exe")
+        ' The executable is taken from the application folder, whatever the working directory. The
+        ' "/" keeps the path whole under Mono, where the new instance then finds its .config.
+        System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath + "/PFrequency v4T.exe")
         Me.Close()
     End Sub
 
@@ -582,9 +582,12 @@ Partial Public Class Interface_principale
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles PictureBox4.Click
 
-        ' Only the active tracker is cleared.
+        ' Only the active tracker is cleared. An empty tracker 1 gives edit and delete their
+        ' default captions back, so that they show help again.
         If Rdb1.Checked = True Then
             T1.Text = ""
+            ModifierUnePlateformeToolStripMenuItem.Text = "Modifier un objet"
+            Supprimer_plateforme.Text = "Supprimer un objet"
         End If
 
         If RdB2.Checked = True Then

@@ -89,13 +89,13 @@ Public Class PFProperty
         End If
 
         If bool = True Then
+            ' The database is the one the main window reads, in the current directory; the
+            ' writes below go to that same file.
             Dim tab As String() = _
-            System.IO.File.ReadAllLines(My.Application.Info.DirectoryPath + "\pfrequency.csv")
+            System.IO.File.ReadAllLines("pfrequency.csv")
 
             Select Case action
                 Case "add"
-                    ' This relative path resolves against the current directory, so it is the file
-                    ' read above only when that directory is the program folder.
                     Dim MyFileS As New System.IO.StreamWriter("pfrequency.csv", True)
                     ' Column order is name;type;country;entity;F1 to F5;blades;TPK;active
                     ' intercept, which differs from the on-screen order.

@@ -46,6 +46,14 @@ Public MustInherit Class Banc
         Return f
     End Function
 
+    ''' <summary>Makes another folder, with a copy of the database, the working directory; returns it.</summary>
+    Protected Function Ailleurs() As String
+        Dim autre = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "pfrequency-ailleurs")).FullName
+        File.Copy(Path.Combine(dossier, "pfrequency.csv"), Path.Combine(autre, "pfrequency.csv"), True)
+        Environment.CurrentDirectory = autre
+        Return autre
+    End Function
+
     ''' <summary>Raises a control's event as Windows Forms does, through its protected On method.</summary>
     Protected Shared Sub Declencher(controle As Object, evenement As String, args As EventArgs)
         controle.GetType().GetMethod("On" & evenement, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public,

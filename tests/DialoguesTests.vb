@@ -52,6 +52,9 @@ Public Class DialoguesTests
 
     <Fact>
     Public Sub Modifier_la_plateforme_du_tracker_1_la_reecrit_en_place()
+        Dim autre = Ailleurs()
+        File.AppendAllLines(Path.Combine(autre, "pfrequency.csv"), {"EXTRA;X;FRA;N;1;2;3;4;5;6;7;8"})
+        Dim avant = Base()
         Dim f = Demarrer()
         Dim p As PFProperty = Formulaires.PFProperty
         f.lstv_platform.Items(4).Selected = True
@@ -63,9 +66,10 @@ Public Class DialoguesTests
                                   p.btn_add.PerformClick()
                               End Sub)
         f.ModifierUnePlateformeToolStripMenuItem.PerformClick()
-        Dim lignes = Base()
+        Dim lignes = File.ReadAllLines(Path.Combine(autre, "pfrequency.csv"))
         Assert.Equal("KILO;SSK;RUS;S;10;77;120;1000;2000;6;18;0", lignes(4))
-        Assert.Equal(10, lignes.Length)
+        Assert.Equal("EXTRA;X;FRA;N;1;2;3;4;5;6;7;8", lignes(10))
+        Assert.Equal(avant, Base())
     End Sub
 
     <Fact>
@@ -86,6 +90,9 @@ Public Class DialoguesTests
     <Fact>
     Public Sub Sans_tracker_1_les_menus_modifier_et_supprimer_montrent_l_aide()
         Dim f = Demarrer()
+        f.lstv_platform.Items(4).Selected = True
+        Declencher(f.lstv_platform, "DoubleClick", EventArgs.Empty)
+        Declencher(f.PictureBox4, "Click", EventArgs.Empty)
         Dim textes As New List(Of String)
         For Each menu In {f.ModifierUnePlateformeToolStripMenuItem, f.Supprimer_plateforme}
             Dim a As Aide = Formulaires.Aide
@@ -99,6 +106,8 @@ Public Class DialoguesTests
 
     <Fact>
     Public Sub L_aide_des_codes_pays_ecrit_les_drapeaux_et_leur_table()
+        File.Delete(Path.Combine(dossier, "flag.htm"))
+        Ailleurs()
         Dim f = Demarrer()
         Dim p As PFProperty = Formulaires.PFProperty
         AuPremierAffichage(Formulaires.Aide, Sub() Return)

@@ -210,6 +210,7 @@ Public Class FenetreTests
         Dim instances = Function() Directory.GetDirectories("/proc").Where(
             Function(d) File.Exists(d & "/cmdline") AndAlso File.ReadAllText(d & "/cmdline").Contains("PFrequency v4T.exe")).Select(Function(d) Path.GetFileName(d)).ToList()
         Dim avant = instances()
+        Ailleurs()
         Dim f = Demarrer()
         Declencher(f.PictureBox3, "Click", EventArgs.Empty)
         Assert.True(f.IsDisposed)
@@ -220,6 +221,7 @@ Public Class FenetreTests
             Threading.Thread.Sleep(100)
         Next
         Assert.NotNull(relance)
+        Assert.False(relance.WaitForExit(3000))
         relance.Kill()
     End Sub
 End Class

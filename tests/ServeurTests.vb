@@ -109,6 +109,21 @@ Public Class ServeurTests
         If File.Exists(copie) Then File.Delete(copie)
         AuPremierAffichage(manuel, Sub() manuel.retour.PerformClick())
         f.Aide_.PerformClick()
-        Assert.Equal(File.ReadAllText(Path.Combine(racine, "stubs", "sites", "downloads.example", "pfrequency", "manuelpfrequency.htm")), File.ReadAllText(copie))
+        Dim page = File.ReadAllText(Path.Combine(racine, "stubs", "sites", "downloads.example", "pfrequency", "manuelpfrequency.htm"))
+        Assert.Equal(page, File.ReadAllText(copie))
+        ' Offline, the window still opens, on the local copy.
+        Formulaires.Manuel = Nothing
+        manuel = Formulaires.Manuel
+        Dim ouvert = False
+        AuPremierAffichage(manuel, Sub() ouvert = True)
+        Dim proxy = Net.WebRequest.DefaultWebProxy
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:1")
+        Try
+            f.Aide_.PerformClick()
+        Finally
+            Net.WebRequest.DefaultWebProxy = proxy
+        End Try
+        Assert.True(ouvert)
+        Assert.Equal(page, File.ReadAllText(copie))
     End Sub
 End Class
