@@ -14,8 +14,6 @@ Partial Public Class Interface_principale
 
         Dim tolerance As Integer = 10
 
-        tolerance = 10
-
         ' CInt throws on empty or non-numeric text; the empty Catch then leaves the label
         ' unchanged.
         Try
@@ -163,9 +161,7 @@ Partial Public Class Interface_principale
                 T1.Text = ("=> " + lstv_platform.SelectedItems(0).Text + " | ")
                 ' Needs at least 12 subitems per row; fewer throws here, outside any Try.
                 For i As Integer = 1 To 11
-                    Dim plateforme_item As ListViewItem
-                    plateforme_item = lstv_platform.SelectedItems(0)
-                    T1.Text = T1.Text + plateforme_item.SubItems(i).Text + " | "
+                    T1.Text = T1.Text + lstv_platform.SelectedItems(0).SubItems(i).Text + " | "
                 Next
 
                 ' Menu captions are only renamed for tracker 1, matching edit and delete, which
@@ -179,9 +175,7 @@ Partial Public Class Interface_principale
             Else
                 T2.Text = ("=> " + lstv_platform.SelectedItems(0).Text + " | ")
                 For i As Integer = 1 To 11
-                    Dim plateforme_item As ListViewItem
-                    plateforme_item = lstv_platform.SelectedItems(0)
-                    T2.Text = T2.Text + plateforme_item.SubItems(i).Text + " | "
+                    T2.Text = T2.Text + lstv_platform.SelectedItems(0).SubItems(i).Text + " | "
 
                 Next
             End If
@@ -325,7 +319,6 @@ Partial Public Class Interface_principale
     Private Sub lbl_notif_LinkClicked(ByVal sender As System.Object, _
                                       ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lbl_notif.LinkClicked
         ' S'affiche uniquement la version est différente de celle en ligne
-        Dim url As String = ""
         ' Shown only when the online version differs; opens the download page on the configured
         ' server.
         ouvrir_page("http://" + My.Settings.serveur +

@@ -64,9 +64,9 @@ Partial Public Class Interface_principale
                 ' 120 with tolerance 5 matches inputs 115 to 125. Bounds go through CInt, so a
                 ' fractional tolerance is rounded into the bound.
                 If an_rem_f1 >= CInt(data(4) - tol_f1) And an_rem_f1 <= CInt(data(4)) Or an_rem_f1 >= CInt(data(4)) And an_rem_f1 <= CInt(data(4) + tol_f1) Then
-                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0).ToString)
+                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0))
                     For j As Integer = 1 To 11 Step 1
-                        ligne.SubItems.Add(data(j).ToString())
+                        ligne.SubItems.Add(data(j))
                     Next
                 End If
             Next
@@ -90,9 +90,9 @@ Partial Public Class Interface_principale
                 Dim data As String() = plateformes(i).Split(";")
                 ' Field 5 is the second frequency.
                 If an_rem_f2 >= CInt(data(5) - tol_f2) And an_rem_f2 <= CInt(data(5)) Or an_rem_f2 >= CInt(data(5)) And an_rem_f2 <= CInt(data(5) + tol_f2) Then
-                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0).ToString)
+                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0))
                     For j As Integer = 1 To 11 Step 1
-                        ligne.SubItems.Add(data(j).ToString())
+                        ligne.SubItems.Add(data(j))
                     Next
                 End If
             Next
@@ -117,9 +117,9 @@ Partial Public Class Interface_principale
                 Dim data As String() = plateformes(i).Split(";")
                 ' Field 6 is the third frequency.
                 If an_rem_f3 >= CInt(data(6) - tol_f3) And an_rem_f3 <= CInt(data(6)) Or an_rem_f3 >= CInt(data(6)) And an_rem_f3 <= CInt(data(6) + tol_f3) Then
-                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0).ToString)
+                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0))
                     For j As Integer = 1 To 11 Step 1
-                        ligne.SubItems.Add(data(j).ToString())
+                        ligne.SubItems.Add(data(j))
                     Next
                 End If
             Next
@@ -148,9 +148,9 @@ Partial Public Class Interface_principale
                 Dim data As String() = plateformes(i).Split(";")
                 ' Field 7.
                 If an_sph_f4 >= CInt(data(7) - tol_f4) And an_sph_f4 <= CInt(data(7)) Or an_sph_f4 >= CInt(data(7)) And an_sph_f4 <= CInt(data(7) + tol_f4) Then
-                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0).ToString)
+                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0))
                     For j As Integer = 1 To 11 Step 1
-                        ligne.SubItems.Add(data(j).ToString())
+                        ligne.SubItems.Add(data(j))
                     Next
                 End If
             Next
@@ -174,9 +174,9 @@ Partial Public Class Interface_principale
                 Dim data As String() = plateformes(i).Split(";")
                 ' Field 8.
                 If an_sph_f5 >= CInt(data(8) - tol_f5) And an_sph_f5 <= CInt(data(8)) Or an_sph_f5 >= CInt(data(8)) And an_sph_f5 <= CInt(data(8) + tol_f5) Then
-                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0).ToString)
+                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0))
                     For j As Integer = 1 To 11 Step 1
-                        ligne.SubItems.Add(data(j).ToString())
+                        ligne.SubItems.Add(data(j))
                     Next
                 End If
             Next
@@ -200,9 +200,9 @@ Partial Public Class Interface_principale
                 Dim data As String() = plateformes(i).Split(";")
                 ' Compares against field 5, the same column as the rem F2 search.
                 If an_coq_f2 >= CInt(data(5) - tol_coq_f2) And an_coq_f2 <= CInt(data(5)) Or an_coq_f2 >= CInt(data(5)) And an_coq_f2 <= CInt(data(5) + tol_coq_f2) Then
-                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0).ToString)
+                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0))
                     For j As Integer = 1 To 11 Step 1
-                        ligne.SubItems.Add(data(j).ToString())
+                        ligne.SubItems.Add(data(j))
                     Next
                 End If
             Next
@@ -227,9 +227,9 @@ Partial Public Class Interface_principale
                 Dim data As String() = plateformes(i).Split(";")
                 ' Compares against field 6, the same column as the rem F3 search.
                 If an_coq_f3 >= CInt(data(6) - tol_coq_f3) And an_coq_f3 <= CInt(data(6)) Or an_coq_f3 >= CInt(data(6)) And an_coq_f3 <= CInt(data(6) + tol_coq_f3) Then
-                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0).ToString)
+                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0))
                     For j As Integer = 1 To 11 Step 1
-                        ligne.SubItems.Add(data(j).ToString())
+                        ligne.SubItems.Add(data(j))
                     Next
                 End If
             Next
@@ -253,9 +253,9 @@ Partial Public Class Interface_principale
                 Dim data As String() = plateformes(i).Split(";")
                 ' Field 11.
                 If F_act_Int >= CInt(data(11) - tol_f_act_int) And F_act_Int <= CInt(data(11)) Or F_act_Int >= CInt(data(11)) And F_act_Int <= CInt(data(11) + tol_f_act_int) Then
-                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0).ToString)
+                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0))
                     For j As Integer = 1 To 11 Step 1
-                        ligne.SubItems.Add(data(j).ToString())
+                        ligne.SubItems.Add(data(j))
                     Next
                 End If
             Next
@@ -279,9 +279,9 @@ Partial Public Class Interface_principale
                 ' Exact match on field 9, rounded to an integer. The tolerance does not widen this
                 ' search.
                 If enga_pale = CInt(CDbl(data(9))) Then
-                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0).ToString)
+                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0))
                     For j As Integer = 1 To 11 Step 1
-                        ligne.SubItems.Add(data(j).ToString())
+                        ligne.SubItems.Add(data(j))
                     Next
                 End If
             Next
@@ -322,9 +322,9 @@ Partial Public Class Interface_principale
                 ' A platform is listed only when all three frequencies fall within tolerance of
                 ' fields 4, 5 and 6.
                 If (an_rem_f1 >= CInt(data(4) - tol_rem) And an_rem_f1 <= CInt(data(4)) Or an_rem_f1 >= CInt(data(4)) And an_rem_f1 <= CInt(data(4) + tol_rem)) And (an_rem_f2 >= CInt(data(5) - tol_rem) And an_rem_f2 <= CInt(data(5)) Or an_rem_f2 >= CInt(data(5)) And an_rem_f2 <= CInt(data(5) + tol_rem)) And (an_rem_f3 >= CInt(data(6) - tol_rem) And an_rem_f3 <= CInt(data(6)) Or an_rem_f3 >= CInt(data(6)) And an_rem_f3 <= CInt(data(6) + tol_rem)) Then
-                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0).ToString)
+                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0))
                     For j As Integer = 1 To 11 Step 1
-                        ligne.SubItems.Add(data(j).ToString())
+                        ligne.SubItems.Add(data(j))
                     Next
                 End If
             Next
@@ -359,9 +359,9 @@ Partial Public Class Interface_principale
             For i As Integer = 0 To plateformes.Length - 1 Step 1
                 Dim data As String() = plateformes(i).Split(";")
                 If (an_coq_f2 >= CInt(data(5) - tol_coq) And an_coq_f2 <= CInt(data(5)) Or an_coq_f2 >= CInt(data(5)) And an_coq_f2 <= CInt(data(5) + tol_coq)) And (an_coq_f3 >= CInt(data(6) - tol_coq) And an_coq_f3 <= CInt(data(6)) Or an_coq_f3 >= CInt(data(6)) And an_coq_f3 <= CInt(data(6) + tol_coq)) Then
-                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0).ToString)
+                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0))
                     For j As Integer = 1 To 11 Step 1
-                        ligne.SubItems.Add(data(j).ToString())
+                        ligne.SubItems.Add(data(j))
                     Next
                 End If
             Next
@@ -396,9 +396,9 @@ Partial Public Class Interface_principale
             For i As Integer = 0 To plateformes.Length - 1 Step 1
                 Dim data As String() = plateformes(i).Split(";")
                 If (an_sph_f4 >= CDbl(data(7) - tol_coq) And an_sph_f4 <= CInt(data(7)) Or an_sph_f4 >= CInt(data(7)) And an_sph_f4 <= CInt(data(7) + tol_coq)) And (an_sph_f5 >= CInt(data(8) - tol_coq) And an_sph_f5 <= CInt(data(8)) Or an_sph_f5 >= CInt(data(8)) And an_sph_f5 <= CInt(data(8) + tol_coq)) Then
-                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0).ToString)
+                    Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0))
                     For j As Integer = 1 To 11 Step 1
-                        ligne.SubItems.Add(data(j).ToString())
+                        ligne.SubItems.Add(data(j))
                     Next
                 End If
             Next
@@ -412,7 +412,7 @@ Partial Public Class Interface_principale
     Public Sub result()
 
         ' Zero and one take the singular "Unité". Only counts above one take "Unités".
-        Dim nbr_resultat As Double = Me.lstv_platform.Items.Count
+        Dim nbr_resultat As Integer = Me.lstv_platform.Items.Count
         Dim n_surface As Integer = 0
         Dim n_sous_marin As Integer = 0
         Dim n_torpille As Integer = 0
@@ -426,9 +426,6 @@ Partial Public Class Interface_principale
         ' selon le type 
 
 
-        n_surface = 0
-        n_sous_marin = 0
-        n_torpille = 0
         Try
             Dim act As String = ""
             For l As Integer = 0 To lstv_platform.Items.Count - 1
@@ -478,8 +475,6 @@ Partial Public Class Interface_principale
     ''' </summary>
     Private Sub txb_mir_cap_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txb_mir_cap.TextChanged
         Dim ombre As Integer = 10
-
-        ombre = 10
         Try
             Dim ref_in As Integer = CInt(txb_mir_cap.Text)
             Dim azi_in As Integer = CInt(txb_mir_azi.Text)

@@ -36,7 +36,6 @@ Class ListViewItemComparer
                 ' Descending order swaps the operands rather than negating the result.
                 returnVal = String.Compare(CType(y, ListViewItem).SubItems(col).Text, CType(x, ListViewItem).SubItems(col).Text)
             End If
-        Else
         End If
         Return returnVal
 

@@ -131,7 +131,6 @@ Public Class PFProperty
                         ' parts of pf; only the first match is replaced, and if none matches the
                         ' file stays unchanged while the dialog still closes.
                         If split1(0) = split2(0) And split1(2) = split2(2) Then
-                            Dim ix As Integer = i
                             arr.RemoveAt(i)
                             ' Inserting at the same index keeps the edited record in its original
                             ' position in the file.
@@ -172,7 +171,6 @@ Public Class PFProperty
                         Dim split2 As String() = Split(pf, " | ")
 
                         If split1(0) = split2(0) And split1(2) = split2(2) Then
-                            Dim ix As Integer = i
                             arr.RemoveAt(i)
                             Dim MyFileS2 = New System.IO.StreamWriter("pfrequency.csv", False)
                             For j As Integer = 0 To arr.Count - 1
