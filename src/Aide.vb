@@ -92,10 +92,10 @@ Public Class Aide
         ' Uppercased for display, for example "corée du sud" gives "CORÉE DU SUD".
         Return categorie.ToUpper
     End Function
-    Private Sub notif_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Aide_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         WebBrowser1.Visible = False
     End Sub
-    Private Sub notif_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Aide_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' req must be set before the form loads. Any other value leaves Label1 with its
         ' design-time text.
         Select Case req
@@ -147,7 +147,7 @@ Public Class Aide
         End Select
     End Sub
     'Action du bouton fermer.
-    Private Sub btn_getsql_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_fermer.Click
+    Private Sub btn_fermer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_fermer.Click
         WebBrowser1.Visible = False
         Me.Close()
     End Sub

@@ -57,7 +57,7 @@ Partial Public Class Interface_principale
         End Try
     End Sub
 
-    Private Sub drapreau_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Private Sub drapeau_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles drapeau.CheckedChanged
         Dim max_index As Integer = ImageList1.Images.Count
         Dim randoms As New Random
@@ -188,7 +188,7 @@ Partial Public Class Interface_principale
         End If
     End Sub
 
-    Private Sub ListView1_ColumnClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) _
+    Private Sub lstv_platform_ColumnClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) _
         Handles lstv_platform.ColumnClick
         If lstv_platform.Sorting = SortOrder.Ascending Then
             lstv_platform.Sorting = SortOrder.Descending
@@ -348,7 +348,7 @@ Partial Public Class Interface_principale
         PictureBox3.Image = My.Resources.inactiv_refresh
     End Sub
 
-    Private Sub RA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Private Sub ajout_pf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles ajout_pf.Click
         PFProperty.action = ("add")
         PFProperty.ShowDialog()
@@ -641,7 +641,7 @@ Partial Public Class Interface_principale
         APropos.Dispose()
     End Sub
 
-    Private Sub MisesàjourAutoToolStripMenuItem_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Private Sub itm_maj_auto_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles itm_maj_auto.CheckedChanged
         ' The icon appears only when automatic updates are off, as a visible reminder.
         If itm_maj_auto.Checked = True Then
@@ -663,7 +663,7 @@ Partial Public Class Interface_principale
     Private Sub drapeau_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles drapeau.Click
     End Sub
 
-    Private Sub MisesàjourAutoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Private Sub itm_maj_auto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles itm_maj_auto.Click
     End Sub
 

@@ -15,14 +15,14 @@ Partial Public Class Interface_principale
         End If
     End Sub
 
-    Private Sub Button1_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_all_pf.MouseEnter
+    Private Sub btn_all_pf_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_all_pf.MouseEnter
         ' On hover the two colours swap: the dark green background becomes the text colour and
         ' Lime fills the button. MouseLeave puts them back.
         btn_all_pf.ForeColor = Color.FromArgb(255, 0, 34, 0)
         btn_all_pf.BackColor = Color.Lime
     End Sub
 
-    Private Sub Button1_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_all_pf.MouseLeave
+    Private Sub btn_all_pf_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_all_pf.MouseLeave
         btn_all_pf.ForeColor = Color.DarkGreen
         btn_all_pf.BackColor = Color.FromArgb(255, 0, 34, 0)
     End Sub
@@ -66,15 +66,15 @@ Partial Public Class Interface_principale
         MenuStrip1.ForeColor = Color.Black
     End Sub
 
-    Private Sub OPTIONSToolStripMenuItem_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles OPTIONS.MouseEnter
+    Private Sub OPTIONS_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles OPTIONS.MouseEnter
         MenuStrip1.ForeColor = Color.Black
     End Sub
 
-    Private Sub OPTIONSToolStripMenuItem_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles OPTIONS.MouseLeave
+    Private Sub OPTIONS_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles OPTIONS.MouseLeave
         MenuStrip1.ForeColor = Color.Silver
     End Sub
 
-    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub Interface_principale_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         'Chargement de l'interface
         btn_all_pf.PerformClick()
         ' This is cleared on every launch, so no value carries over between sessions.

@@ -10,7 +10,7 @@ Public Class PFProperty
     ''' </summary>
     Public pf As String = ""
 
-    Private Sub pf_ajout_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PFProperty_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Select Case action
             Case "add"
                 Me.Text = "Ajouter une plateforme"
