@@ -12,7 +12,7 @@ Partial Public Class Interface_principale
     Private Sub txb_mir_azi_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles txb_mir_azi.TextChanged
 
-        Dim tolerance As Integer = 10
+        Dim ombre As Integer = 10
 
         ' CInt throws on empty or non-numeric text; the empty Catch then leaves the label
         ' unchanged.
@@ -27,28 +27,28 @@ Partial Public Class Interface_principale
                 ' with azimuth 0. A reset heading does not recompute until the azimuth changes, as
                 ' only the azimuth box is handled.
                 txb_mir_azi.Text = ("0")
-            ElseIf azi < cap + tolerance And azi > cap - tolerance Then
+            ElseIf azi < cap + ombre And azi > cap - ombre Then
                 lbl_mir.Text = ("Ombre")
             Else
                 ' Mirror bearing is 2 × cap − azi, e.g. cap 90 and azi 40 give 140; cap 10 and azi
                 ' 300 give −280, which wraps to 80. With both inputs in 0–359 one wrap is enough,
                 ' so the result ends in 0–359.
-                Dim result As Integer = cap - azi
-                Dim result2 As Integer = (cap + result)
+                Dim cal As Integer = cap - azi
+                Dim res As Integer = cap + cal
 
-                If result2 < 0 Then
-                    result2 = result2 + 360
+                If res < 0 Then
+                    res = res + 360
                 End If
 
-                If result2 >= 360 Then
-                    result2 = result2 - 360
+                If res >= 360 Then
+                    res = res - 360
                 End If
 
                 ' Below 100 the bearing is padded to three digits, so 80 shows as "080".
-                If result2 < 100 Then
-                    lbl_mir.Text = (result2.ToString("000"))
+                If res < 100 Then
+                    lbl_mir.Text = (res.ToString("000"))
                 Else
-                    lbl_mir.Text = (result2.ToString)
+                    lbl_mir.Text = (res.ToString)
                 End If
 
             End If
@@ -262,9 +262,9 @@ Partial Public Class Interface_principale
     End Sub
 
     ''' <summary>
-    ''' Only the first call with a network available reaches the download, because m is counted
-    ''' before the check and never reset. Without a network m is not incremented, so the next wheel
-    ''' event tries again.
+    ''' Only the first call with a network available reaches the download, because nbre_verif_maj
+    ''' is counted before the check and never reset. Without a network it is not incremented, so the
+    ''' next wheel event tries again.
     ''' </summary>
     Private Sub maj_mess()
         If My.Computer.Network.IsAvailable = True Then
@@ -272,8 +272,8 @@ Partial Public Class Interface_principale
             ' database version.
             Dim bdd_ligne() As String = Split(plateformes(0), ";")
             Dim bdd_version As String = bdd_ligne(0)
-            m = m + 1
-            If m = 1 Then
+            nbre_verif_maj = nbre_verif_maj + 1
+            If nbre_verif_maj = 1 Then
                 Try
 
 

@@ -2,7 +2,7 @@ Partial Public Class Interface_principale
     Inherits System.Windows.Forms.Form
 
     Public Sub New()
-        m = 0
+        nbre_verif_maj = 0
         InitializeComponent()
         ' The path is relative, so the database is looked up in the current working directory. It
         ' must load here, before Load runs the search over plateformes.

@@ -392,10 +392,10 @@ Partial Public Class Interface_principale
             an_sph_f5 = CInt(txb_sph_F5.Text)
             an_sph_f4 = CInt(txb_sph_F4.Text)
 
-            Dim tol_coq As Decimal = tolerence.Value
+            Dim tol_sph As Decimal = tolerence.Value
             For i As Integer = 0 To plateformes.Length - 1 Step 1
                 Dim data As String() = plateformes(i).Split(";")
-                If (an_sph_f4 >= CDbl(data(7) - tol_coq) And an_sph_f4 <= CInt(data(7)) Or an_sph_f4 >= CInt(data(7)) And an_sph_f4 <= CInt(data(7) + tol_coq)) And (an_sph_f5 >= CInt(data(8) - tol_coq) And an_sph_f5 <= CInt(data(8)) Or an_sph_f5 >= CInt(data(8)) And an_sph_f5 <= CInt(data(8) + tol_coq)) Then
+                If (an_sph_f4 >= CDbl(data(7) - tol_sph) And an_sph_f4 <= CInt(data(7)) Or an_sph_f4 >= CInt(data(7)) And an_sph_f4 <= CInt(data(7) + tol_sph)) And (an_sph_f5 >= CInt(data(8) - tol_sph) And an_sph_f5 <= CInt(data(8)) Or an_sph_f5 >= CInt(data(8)) And an_sph_f5 <= CInt(data(8) + tol_sph)) Then
                     Dim ligne As ListViewItem = lstv_platform.Items.Add(data(0))
                     For j As Integer = 1 To 11 Step 1
                         ligne.SubItems.Add(data(j))
@@ -427,12 +427,12 @@ Partial Public Class Interface_principale
 
 
         Try
-            Dim act As String = ""
+            Dim entite As String = ""
             For l As Integer = 0 To lstv_platform.Items.Count - 1
                 ' The kind code comes from field 3: "N" for surface, "A" for torpedo, "S" for
                 ' submarine. If a row has too few subitems, counting stops there.
-                act = lstv_platform.Items(l).SubItems(3).Text
-                Select Case act
+                entite = lstv_platform.Items(l).SubItems(3).Text
+                Select Case entite
                     Case "N"
                         n_surface += 1
                     Case "A"

@@ -13,7 +13,7 @@ Partial Public Class Interface_principale
     ''' <summary>
     ''' This starts at 0 until assigned.
     ''' </summary>
-    Dim m As Integer
+    Dim nbre_verif_maj As Integer
     ''' <summary>
     ''' This starts as Nothing, not an empty string, so calling a member on it before assignment
     ''' throws.
