@@ -2,95 +2,95 @@ Imports System.IO
 Public Class Aide
     Public req As String
     'Détermine le nom du pays en fonction de son code.
-    Private Function nom_pays(ByVal filename As String) As String
-        Dim categorie As String = ""
+    Private Function nom_pays(ByVal code As String) As String
+        Dim nom As String = ""
 
         ' Matching ignores case. An unknown code leaves the name empty, so that table cell stays
         ' blank.
-        Select Case filename.ToLower
+        Select Case code.ToLower
             Case "rus"
-                categorie = "russie"
+                nom = "russie"
             Case "fra"
-                categorie = "france"
+                nom = "france"
             Case "arg"
-                categorie = "argentine"
+                nom = "argentine"
             Case "aus"
-                categorie = "australie"
+                nom = "australie"
             Case "bra"
-                categorie = "brésil"
+                nom = "brésil"
             Case "can"
-                categorie = "canada"
+                nom = "canada"
             Case "chl"
-                categorie = "chili"
+                nom = "chili"
             Case "chn"
-                categorie = "chine"
+                nom = "chine"
             Case "civ"
-                categorie = "civil"
+                nom = "civil"
             Case "deu"
-                categorie = "allemagne"
+                nom = "allemagne"
             Case "dza"
-                categorie = "algérie"
+                nom = "algérie"
             Case "ecu"
-                categorie = "équateur"
+                nom = "équateur"
             Case "egy"
-                categorie = "égypte"
+                nom = "égypte"
             Case "esp"
-                categorie = "espagne"
+                nom = "espagne"
             Case "gbr"
-                categorie = "grande-bretagne"
+                nom = "grande-bretagne"
             Case "idn"
-                categorie = "indonésie"
+                nom = "indonésie"
             Case "ind"
-                categorie = "inde"
+                nom = "inde"
             Case "irn"
-                categorie = "iran"
+                nom = "iran"
             Case "isr"
-                categorie = "israël"
+                nom = "israël"
             Case "ita"
-                categorie = "italie"
+                nom = "italie"
             Case "jpn"
-                categorie = "japon"
+                nom = "japon"
             Case "kor"
-                categorie = "corée du sud"
+                nom = "corée du sud"
             Case "lby"
-                categorie = "libie"
+                nom = "libie"
             Case "mys"
-                categorie = "malaisie"
+                nom = "malaisie"
             Case "nld"
-                categorie = "hollande"
+                nom = "hollande"
             Case "nor"
-                categorie = "norvège"
+                nom = "norvège"
             Case "nzl"
-                categorie = "nouvelle zélande"
+                nom = "nouvelle zélande"
             Case "pak"
-                categorie = "pakistan"
+                nom = "pakistan"
             Case "per"
-                categorie = "pérou"
+                nom = "pérou"
             Case "pol"
-                categorie = "pologne"
+                nom = "pologne"
             Case "prk"
-                categorie = "corée du nord"
+                nom = "corée du nord"
             Case "sgp"
-                categorie = "singapour"
+                nom = "singapour"
             Case "tha"
-                categorie = "thaïlande"
+                nom = "thaïlande"
             Case "tur"
-                categorie = "turquie"
+                nom = "turquie"
             Case "twn"
-                categorie = "taïwan"
+                nom = "taïwan"
             Case "usa"
-                categorie = "états-unis"
+                nom = "états-unis"
             Case "ven"
-                categorie = "vénézuella"
+                nom = "vénézuella"
             Case "vnm"
-                categorie = "vietnam"
+                nom = "vietnam"
             Case "yug"
-                categorie = "yougoslavie"
+                nom = "yougoslavie"
             Case "col"
-                categorie = "colombie"
+                nom = "colombie"
         End Select
         ' Uppercased for display, for example "corée du sud" gives "CORÉE DU SUD".
-        Return categorie.ToUpper
+        Return nom.ToUpper
     End Function
     Private Sub Aide_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         WebBrowser1.Visible = False
@@ -104,7 +104,7 @@ Public Class Aide
             Case "supprime"
                 Label1.Text = "Pour supprimer une plateforme, sélectionnez le tracker n°1 en bas de l'interface puis double-cliquez sur la plateforme à supprimer dans la liste. Quand le tracker n°1 est rempli, rendez vous dans 'OPTIONS > Base de données > Supprimer 'Nom_de_la_plateforme'. Une nouvelle fenêtre s'affiche. Cliquez sur 'SUPPRIMER' pour supprimer la plateforme. ATTENTION ! : La suppression est irreversible."
             Case "aide_flag"
-                Dim INPUTs As String = "<tr ><td style=""border-bottom:solid 1px lime;"" width=""25%"">Drapeaux</td><td style=""border-bottom:solid 1px lime;"" width=""25%"">Codes OTAN</td><td style=""border-bottom:solid 1px lime;"" width=""40%"">Pays</td></tr>"
+                Dim lignes As String = "<tr ><td style=""border-bottom:solid 1px lime;"" width=""25%"">Drapeaux</td><td style=""border-bottom:solid 1px lime;"" width=""25%"">Codes OTAN</td><td style=""border-bottom:solid 1px lime;"" width=""40%"">Pays</td></tr>"
                 ' Starts at -1 because it is incremented before use, so the first key pairs with
                 ' image 0.
                 Dim i As Integer = -1
@@ -115,28 +115,28 @@ Public Class Aide
 
                 ' Each key is paired with the image at the same position, and the key becomes the
                 ' saved file name.
-                For Each img As String In Interface_principale.ImageList1.Images.Keys
+                For Each cle As String In Interface_principale.ImageList1.Images.Keys
                     i += 1
                     PictureBox2.Image = Interface_principale.ImageList1.Images.Item(i)
-                    PictureBox2.Image.Save(My.Application.Info.DirectoryPath + "/flags/" & img)
+                    PictureBox2.Image.Save(My.Application.Info.DirectoryPath + "/flags/" & cle)
                 Next
 
                 ' Rows are built from whatever files sit in the folder, including files left by
                 ' earlier runs.
-                Dim exe As String() = IO.Directory.GetFiles(My.Application.Info.DirectoryPath + "\flags\")
+                Dim fichiers As String() = IO.Directory.GetFiles(My.Application.Info.DirectoryPath + "\flags\")
 
-                For n As Integer = 0 To exe.Length - 1
+                For n As Integer = 0 To fichiers.Length - 1
 
                     ' The file name without its extension is taken as the code, for example
                     ' "fra.png" gives code "fra" and country "FRANCE".
-                    INPUTs = INPUTs + "<tr><td><img src=""" & exe(n) & """/ ></td><td>" & System.IO.Path.GetFileNameWithoutExtension(exe(n)) + "</td><td>" & (nom_pays(System.IO.Path.GetFileNameWithoutExtension(exe(n)))) + "</td></tr>"
+                    lignes = lignes + "<tr><td><img src=""" & fichiers(n) & """/ ></td><td>" & System.IO.Path.GetFileNameWithoutExtension(fichiers(n)) + "</td><td>" & (nom_pays(System.IO.Path.GetFileNameWithoutExtension(fichiers(n)))) + "</td></tr>"
                 Next
                 ' Opened once the flags are saved, so a failure there leaves no file open, and in
                 ' the application folder, where the browser loads it. False overwrites any earlier
                 ' page. ISO-8859-1 keeps the French accents readable in the generated HTML.
                 Dim SW As New StreamWriter(My.Application.Info.DirectoryPath + "\flag.htm", False, System.Text.Encoding.GetEncoding("iso-8859-1"))
                 SW.WriteLine("<html><body style=""border:1px solid lime; background-color:black; color:lime;""><head></head><p>Ci-dessous la liste des pays présents dans PFrequency avec leur code OTAN respectif et leur nom.<br> Aidez vous de cette liste pour assigner le code OTAN à votre nouvelle plateforme.</p><table style=""width:100%;"">")
-                SW.WriteLine(INPUTs)
+                SW.WriteLine(lignes)
                 SW.WriteLine("</table></body></html>")
                 ' The file must be complete and closed before the browser loads it below.
                 SW.Flush()

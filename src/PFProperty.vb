@@ -59,7 +59,7 @@ Public Class PFProperty
         Dim t_pale As String = Txb_Pale.Text
         Dim t_tpk As String = txb_tpk.Text
         Dim t_entity As String = txb_entity.Text
-        Dim bool As Boolean = True
+        Dim valide As Boolean = True
         ' Each failing check overwrites this code, so only the message of the last failing check
         ' is shown, with the entity check taking precedence.
         Dim MsgBox_select As String = "0"
@@ -69,7 +69,7 @@ Public Class PFProperty
         For Each child_control As Control In Me.Controls
             If TypeOf child_control Is TextBox _
                 And (child_control.Text = "-" Or child_control.Text = "") Then
-                bool = False
+                valide = False
                 MsgBox_select = "1"
             End If
         Next
@@ -77,18 +77,18 @@ Public Class PFProperty
         If Not IsNumeric(t_f1) Or Not IsNumeric(t_f2) Or Not IsNumeric(t_f3) _
             Or Not IsNumeric(t_f4) Or Not IsNumeric(t_f5) Or Not IsNumeric(t_active_int) _
             Or Not IsNumeric(t_tpk) Or Not IsNumeric(t_pale) Then
-            bool = False
+            valide = False
             MsgBox_select = "2"
         End If
 
         ' The comparison is case-sensitive, so a lowercase letter fails here and the ToUpper below
         ' never changes the stored value.
         If Not (t_entity = "N" Or t_entity = "S" Or t_entity = "A") Then
-            bool = False
+            valide = False
             MsgBox_select = "3"
         End If
 
-        If bool = True Then
+        If valide = True Then
             ' The database is the one the main window reads, in the current directory; the
             ' writes below go to that same file.
             Dim tab As String() = _
