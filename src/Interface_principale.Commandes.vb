@@ -44,12 +44,8 @@ Partial Public Class Interface_principale
                     res = res - 360
                 End If
 
-                ' Below 100 the bearing is padded to three digits, so 80 shows as "080".
-                If res < 100 Then
-                    lbl_mir.Text = (res.ToString("000"))
-                Else
-                    lbl_mir.Text = (res.ToString)
-                End If
+                ' The bearing is always shown in three digits, so 80 shows as "080".
+                lbl_mir.Text = res.ToString("000")
 
             End If
 

@@ -515,12 +515,8 @@ Partial Public Class Interface_principale
             ' becomes 340.
             If res < 0 Then res += 360
             If res >= 360 Then res -= 360
-            ' Values below 100 are padded to three digits, so 70 is shown as "070" and 5 as "005".
-            If res < 100 Then
-                lbl_mir.Text = res.ToString("000")
-            Else
-                lbl_mir.Text = res.ToString
-            End If
+            ' The bearing is always shown in three digits, so 70 is shown as "070" and 5 as "005".
+            lbl_mir.Text = res.ToString("000")
         Catch
         End Try
     End Sub
